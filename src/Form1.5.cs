@@ -1,5 +1,4 @@
 namespace marketwatcheryahoo {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Form1 : global::System.Windows.Forms.Form {
         internal virtual global::System.Windows.Forms.Button Button42 { get; set; }
         internal virtual global::System.Windows.Forms.TextBox preprice42 { get; set; }

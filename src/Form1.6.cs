@@ -5,7 +5,6 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace marketwatcheryahoo
 {
-	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Form1 : Form
 	{
 		/// <summary>

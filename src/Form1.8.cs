@@ -43,6 +43,28 @@ namespace marketwatcheryahoo
 		private bool startwb;
 		private System.DateTime logupdated;
 		private bool closeflag;
+		private byte index;
+		private string companyurl;
+		private bool codecheckflag;
+		private bool codecheckflag2;
+		private bool codeexistflag;
+		private bool peroryencheckflag;
+		private System.Net.HttpWebRequest codecheckrequest;
+		private System.Net.WebResponse codecheckresponse;
+		private System.IO.Stream codecheckresponsestream;
+		private System.IO.StreamReader codecheckresponsestreamreader;
+		private string codecheckhtml;
+		private int headpos;
+		private int tailpos;
+		// Left from another version: set in the constructor and read nowhere in this one.
+		private string URL;
+		private System.Data.DataSet urlwordsds;
+		private System.Windows.Forms.WebBrowser wb;
+		private System.Random RandomTimer;
+		private System.Diagnostics.Stopwatch sw;
+		private FileTransfer1.FileTransfer urlwords;
+		private FileTransfer1.FileTransfer updatelog;
+		private FileTransfer1.FileTransfer updateclick;
 
 		private void readstock()
 		{
@@ -466,6 +488,34 @@ namespace marketwatcheryahoo
 			marketwatcheryahoo.My.MyProject.Forms.AboutBox1.Show();
 		}
 
+		private void informationmenu_Click(System.Object sender, System.EventArgs e)
+		{
+			marketwatcheryahoo.My.MyProject.Forms.Form2.Show();
+			marketwatcheryahoo.My.MyProject.Forms.Form2.Activate();
+			marketwatcheryahoo.My.MyProject.Forms.Form2.WebBrowser2.Navigate("http://www.support.example/Inquiry.aspx");
+		}
+
+		// Timer2 and WebBrowser0 are left from another version: nothing in this one creates them.
+		private void Timer2_Tick(object sender, System.EventArgs e)
+		{
+		}
+
+		private void webBrowser0_documentcompleted(object sender, System.Windows.Forms.WebBrowserDocumentCompletedEventArgs e)
+		{
+		}
+
+		private void webBrowser0_progresschanged(object sender, System.Windows.Forms.WebBrowserProgressChangedEventArgs e)
+		{
+		}
+
+		private void webBrowser0_Navigated(object sender, System.Windows.Forms.WebBrowserNavigatedEventArgs e)
+		{
+		}
+
+		private void webBrowser0_Navigating(object sender, System.Windows.Forms.WebBrowserNavigatingEventArgs e)
+		{
+		}
+
 		/// <summary>
 		/// This resets the controls so the user can start again. It must clear startflag, because
 		/// readstock's loop only exits on that flag.
@@ -482,47 +532,6 @@ namespace marketwatcheryahoo
 		}
 
 		[System.Runtime.InteropServices.DllImport("kernel32.dll")]
-		private static extern void Sleep( System.Int64 dwMilliseconds );  
-
-		private System.Windows.Forms.ToolStripStatusLabel _timelbl;
-
-		internal virtual System.Windows.Forms.ToolStripStatusLabel timelbl
-		{
-			get
-			{
-				return this._timelbl;
-			}
-			set
-			{
-				this._timelbl = value;
-			}
-		}
-
-		private System.Windows.Forms.ToolStripStatusLabel _status;
-
-		internal virtual System.Windows.Forms.ToolStripStatusLabel status
-		{
-			get
-			{
-				return this._status;
-			}
-			set
-			{
-				this._status = value;
-			}
-		}
-
-		private System.Windows.Forms.Button _startbtn;
-		internal virtual System.Windows.Forms.Button startbtn
-		{
-			get
-			{
-				return this._startbtn;
-			}
-			set
-			{
-				this._startbtn = value;
-			}
-		}
+		private static extern void Sleep( System.Int64 dwMilliseconds );
 	}
 }
