@@ -136,7 +136,7 @@ namespace marketwatcheryahoo
 										// oldest and used as the reference. For example, with bars
 										// = 3 the shift does 0←1, 1←2, 2←3, and the newest price
 										// goes into slot 3.
-										if(bars[i] > 1)
+										if(bars[i] > 0)
 										{
 											byte j;
 											byte loopTo;

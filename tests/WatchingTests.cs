@@ -1,0 +1,278 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using Xunit;
+
+namespace marketwatcheryahoo.Tests
+{
+    public class WatchingTests
+    {
+        private const string Fish = "1301,サンプル水産,";
+        private const string Cars = "7203,サンプル自動車,";
+
+        private static string At(int minute) => "2026/12/15 10:" + minute.ToString("00") + ":00";
+
+        /// <summary>
+        /// Gives the site these quotes at this minute and waits till the program has swept them.
+        /// </summary>
+        private static Func<bool> Sweep(Ui ui, int minute, params string[] quotes)
+        {
+            Site.Write(At(minute), quotes);
+            return Ui.Held(() => ui.Form.timelbl.Text == At(minute));
+        }
+
+        private static IEnumerable<Func<bool>> StopAndClose(Ui ui)
+        {
+            ui.Form.startbtn.PerformClick();
+            ui.Form.Close();
+            yield break;
+        }
+
+        [Fact]
+        public void SetLooksTheCodeUpAndLocksTheRow()
+        {
+            Site.Write(At(1), Fish + 1000);
+            using (var ui = new Ui())
+            {
+                ui.Do(() => ui.SetRow(1, "1301", 5, 3));
+
+                Assert.Equal("変更", ui.Button(1).Text);
+                Assert.True(ui.Box("code", 1).ReadOnly);
+                Assert.False(ui.Number("bar", 1).Enabled);
+                Assert.Equal("サンプル水産", ui.Form.ToolTip1.GetToolTip(ui.Box("code", 1)));
+                Assert.Empty(ui.Messages);
+            }
+        }
+
+        [Fact]
+        public void SetRefusesAnUnknownCodeAndABarThatDoesNotDivideAnHour()
+        {
+            Site.Write(At(1), Fish + 1000);
+            using (var ui = new Ui())
+            {
+                ui.Form.bartypemenu.SelectedItem = "分足毎";
+                ui.Do(() => ui.SetRow(2, "1111", 5, 3));
+                ui.Do(() => ui.SetRow(3, "1301", 7, 3));
+
+                Assert.Contains("2番目の証券コードは存在しません。", ui.Messages[0]);
+                Assert.Contains("分足毎の設定は60分を割切れる値を設定して下さい。", ui.Messages[1]);
+                Assert.Equal("設定", ui.Button(2).Text);
+                Assert.False(ui.Box("code", 2).ReadOnly);
+                Assert.Equal("設定", ui.Button(3).Text);
+            }
+        }
+
+        [Fact]
+        public void StartIsRefusedUntilTheRowsAreReady()
+        {
+            Site.Write(At(1), Fish + 1000);
+            using (var ui = new Ui())
+            {
+                ui.Do(() =>
+                {
+                    ui.Form.startbtn.PerformClick();
+                    ui.Button(1).PerformClick();
+                    ui.Form.startbtn.PerformClick();
+                    ui.Box("code", 1).Text = "1301";
+                    ui.Number("percentage", 1).Value = 100;
+                    ui.Button(1).PerformClick();
+                    ui.Form.startbtn.PerformClick();
+                    ui.SetRow(1, "1301", 1, 5);
+                    Site.Write(At(1), Cars + 2500);
+                    ui.Form.startbtn.PerformClick();
+                });
+
+                Assert.Equal(4, ui.Messages.Count);
+                Assert.Contains("コードが一つも入力されていません。", ui.Messages[0]);
+                Assert.Contains("1番目の設定が終了していません。", ui.Messages[1]);
+                Assert.Contains("1番目の設定が100以上となっています。", ui.Messages[2]);
+                Assert.Contains("1番目の証券コードは存在しません。", ui.Messages[3]);
+                Assert.Equal("スタート", ui.Form.startbtn.Text);
+                Assert.True(ui.Form.startbtn.Enabled && ui.Form.roundmenu.Enabled && ui.Button(1).Enabled);
+            }
+        }
+
+        [Fact]
+        public void StartSweepsThePricesOfTheRows()
+        {
+            using (var ui = new Ui())
+            {
+                ui.Run(Script());
+                IEnumerable<Func<bool>> Script()
+                {
+                    Site.Write(At(1), Fish + 1000, Cars + 2500);
+                    ui.SetRow(1, "1301", 1, 5);
+                    ui.SetRow(2, "7203", 1, 5);
+                    ui.Click(ui.Form.startbtn);
+                    yield return Sweep(ui, 1, Fish + 1000, Cars + 2500);
+                    Assert.Equal("株価を取得しています。", ui.Form.status.Text);
+                    Assert.Equal("停止", ui.Form.startbtn.Text);
+                    Assert.False(ui.Form.roundmenu.Enabled);
+                    yield return Sweep(ui, 2, Fish + 1010, Cars + 2450);
+                    yield return Sweep(ui, 3, Fish + 1020, Cars + 2400);
+                    Assert.Equal(new[] { "1020", "1010", "1" }, new[] { ui.Box("price", 1).Text, ui.Box("preprice", 1).Text, ui.Box("percent", 1).Text });
+                    Assert.Equal(new[] { "2400", "2450", "-2" }, new[] { ui.Box("price", 2).Text, ui.Box("preprice", 2).Text, ui.Box("percent", 2).Text });
+                    Assert.Equal(At(3), ui.Form.timelbl.Text);
+                    foreach (Func<bool> step in StopAndClose(ui))
+                    {
+                        yield return step;
+                    }
+                }
+            }
+        }
+
+        [Fact]
+        public void StopEndsTheSweepAndTheClockGoesOn()
+        {
+            using (var ui = new Ui())
+            {
+                ui.Run(Script());
+                IEnumerable<Func<bool>> Script()
+                {
+                    Site.Write(At(1), Fish + 1000);
+                    ui.SetRow(1, "1301", 1, 5);
+                    ui.Click(ui.Form.startbtn);
+                    yield return Sweep(ui, 1, Fish + 1000);
+                    ui.Form.startbtn.PerformClick();
+                    yield return Sweep(ui, 7, Fish + 1200);
+                    Assert.Equal("株価取得を停止しました。", ui.Form.status.Text);
+                    Assert.Equal("1000", ui.Box("price", 1).Text);
+                    Assert.Equal("スタート", ui.Form.startbtn.Text);
+                    Assert.True(ui.Form.roundmenu.Enabled && ui.Button(1).Enabled);
+                    ui.Form.Close();
+                }
+            }
+        }
+
+        [Fact]
+        public void TheSiteGoingAwayStopsTheSweepWithAMessage()
+        {
+            using (var ui = new Ui())
+            {
+                ui.Run(Script());
+                IEnumerable<Func<bool>> Script()
+                {
+                    Site.Write(At(1), Fish + 1000);
+                    ui.SetRow(1, "1301", 1, 5);
+                    ui.Click(ui.Form.startbtn);
+                    yield return Sweep(ui, 1, Fish + 1000);
+                    Site.Stop();
+                    yield return () => ui.Messages.Count == 2;
+                }
+
+                Assert.Contains("株価読込中にエラーが発生しました。", ui.Messages[0]);
+                Assert.Equal("エラーにより停止しました。", ui.Form.status.Text);
+                Assert.Equal("スタート", ui.Form.startbtn.Text);
+                Assert.True(ui.Form.roundmenu.Enabled && ui.Button(1).Enabled);
+            }
+        }
+
+        /// <summary>
+        /// Watches 1301 in row 1 in 分足毎 mode with bar 1, so that 10:02 sets the reference to 1000, then takes
+        /// each price in turn within that minute and gives what row 1 showed for it: change and colour.
+        /// </summary>
+        private static List<string> Watch(Action<Form1> choose, int percentage, params int[] prices)
+        {
+            var shown = new List<string>();
+            using (var ui = new Ui())
+            {
+                ui.Run(Script());
+                IEnumerable<Func<bool>> Script()
+                {
+                    Site.Write(At(1), Fish + 1000);
+                    ui.Form.bartypemenu.SelectedItem = "分足毎";
+                    choose(ui.Form);
+                    ui.SetRow(1, "1301", 1, percentage);
+                    ui.Click(ui.Form.startbtn);
+                    yield return Sweep(ui, 1, Fish + 1000);
+                    yield return Sweep(ui, 2, Fish + 1000);
+                    foreach (int price in prices)
+                    {
+                        yield return Sweep(ui, 2, Fish + price);
+                        shown.Add(ui.Box("percent", 1).Text + " " + ui.Box("percent", 1).BackColor.Name);
+                    }
+
+                    foreach (Func<bool> step in StopAndClose(ui))
+                    {
+                        yield return step;
+                    }
+                }
+            }
+
+            return shown;
+        }
+
+        [Theory]
+        [InlineData("四捨五入", 1025, 975, "3 White", "-3 White")]
+        [InlineData("切上げ", 1021, 979, "3 White", "-3 White")]
+        [InlineData("切捨て", 1029, 971, "2 White", "-2 White")]
+        public void ThePercentChangeIsRoundedAsChosen(string rounding, int up, int down, string upShown, string downShown)
+        {
+            Assert.Equal(new[] { upShown, downShown }, Watch(form => form.roundmenu.SelectedItem = rounding, 50, up, down));
+        }
+
+        [Theory]
+        [InlineData("%", "On", "5 Red", "4 LightPink", "1 White", "-4 LightSkyBlue", "-5 Blue")]
+        [InlineData("%", "Off", "5 Red", "4 White", "1 White", "-4 White", "-5 Blue")]
+        [InlineData("円", "On", "50 Red", "41 White", "10 White", "-41 White", "-50 Blue")]
+        public void TheChangeIsColouredByTheThresholdAndTheAlarmBand(string unit, string alarm, params string[] shown)
+        {
+            // A threshold of 5 in % and of 50 in yen, against a reference of 1000.
+            int threshold = unit == "%" ? 5 : 50;
+            Assert.Equal(shown, Watch(
+                form =>
+                {
+                    form.percentoryenmenu.SelectedItem = unit;
+                    form.alarmonoff.SelectedItem = alarm;
+                    form.alarmsoundmenu.SelectedItem = "Off";
+                },
+                threshold, 1050, 1041, 1010, 959, 950));
+        }
+
+        [Theory]
+        [InlineData(1, new[] { "", "", "1020", "1030" })]
+        [InlineData(2, new[] { "", "", "", "1020", "1030" })]
+        public void BeforeModeTakesThePriceBarMinuteChangesBack(int bar, string[] shown)
+        {
+            Assert.Equal(shown, References("分足前", bar, Enumerable.Range(1, shown.Length).ToArray()));
+        }
+
+        [Fact]
+        public void EveryModeResetsTheReferenceOnTheMinutesThatTheBarDivides()
+        {
+            Assert.Equal(new[] { "", "", "1050", "1050", "1100" }, References("分足毎", 5, 3, 4, 5, 6, 10));
+        }
+
+        /// <summary>
+        /// Watches 1301 in row 1 with this bar, the price 1000 + 10 × the minute, and gives the reference shown
+        /// at each minute.
+        /// </summary>
+        private static List<string> References(string bartype, int bar, params int[] minutes)
+        {
+            var shown = new List<string>();
+            using (var ui = new Ui())
+            {
+                ui.Run(Script());
+                IEnumerable<Func<bool>> Script()
+                {
+                    Site.Write(At(minutes[0]), Fish + 1000);
+                    ui.Form.bartypemenu.SelectedItem = bartype;
+                    ui.SetRow(1, "1301", bar, 50);
+                    ui.Click(ui.Form.startbtn);
+                    foreach (int minute in minutes)
+                    {
+                        yield return Sweep(ui, minute, Fish + (1000 + 10 * minute));
+                        shown.Add(ui.Box("preprice", 1).Text);
+                    }
+
+                    foreach (Func<bool> step in StopAndClose(ui))
+                    {
+                        yield return step;
+                    }
+                }
+            }
+
+            return shown;
+        }
+    }
+}
