@@ -27,11 +27,25 @@ namespace marketwatcheryahoo.Tests
         {
             // The user settings go to a folder of the tests' own.
             Environment.SetEnvironmentVariable("XDG_DATA_HOME", Folder);
+            AppDomain.CurrentDomain.ProcessExit += (sender, e) =>
+            {
+                if (Directory.Exists(Folder))
+                {
+                    Directory.Delete(Folder, true);
+                }
+            };
         }
 
-        internal Ui()
+        /// <summary>
+        /// Starts Form1 with empty settings, as on a first run, or with those saved before.
+        /// </summary>
+        internal Ui(bool keepSettings = false)
         {
-            MySettingsProperty.Settings.Reset();
+            if (!keepSettings)
+            {
+                MySettingsProperty.Settings.Reset();
+            }
+
             Form = new Form1();
             Form.Show();
         }
