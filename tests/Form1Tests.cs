@@ -2,6 +2,7 @@ using Xunit;
 
 namespace marketwatcheryahoo.Tests
 {
+    [Collection("Windows")]
     public class Form1Tests
     {
         [Fact]

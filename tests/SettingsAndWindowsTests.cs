@@ -8,6 +8,7 @@ using Xunit;
 
 namespace marketwatcheryahoo.Tests
 {
+    [Collection("Windows")]
     public class SettingsAndWindowsTests
     {
         private static void DoubleClick(Control control) =>

@@ -24,7 +24,6 @@ namespace marketwatcheryahoo.Tests
             Port = ((IPEndPoint)listener.LocalEndpoint).Port;
             listener.Stop();
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" + Port);
-            AppDomain.CurrentDomain.ProcessExit += (sender, e) => Stop();
         }
 
         /// <summary>

@@ -10,10 +10,27 @@ using System.Windows.Forms;
 using marketwatcheryahoo.My;
 using Xunit;
 
-[assembly: CollectionBehavior(DisableTestParallelization = true)]
-
 namespace marketwatcheryahoo.Tests
 {
+    /// <summary>
+    /// The tests that show windows run one after another; the site and the settings folder go when they end.
+    /// </summary>
+    [CollectionDefinition("Windows")]
+    public sealed class Windows : ICollectionFixture<Windows.Cleanup>
+    {
+        public sealed class Cleanup : IDisposable
+        {
+            public void Dispose()
+            {
+                Site.Stop();
+                if (Directory.Exists(Ui.Folder))
+                {
+                    Directory.Delete(Ui.Folder, true);
+                }
+            }
+        }
+    }
+
     /// <summary>
     /// Drives a Form1 shown as the program shows it, through its own controls, on the test's thread.
     /// </summary>
@@ -27,13 +44,6 @@ namespace marketwatcheryahoo.Tests
         {
             // The user settings go to a folder of the tests' own.
             Environment.SetEnvironmentVariable("XDG_DATA_HOME", Folder);
-            AppDomain.CurrentDomain.ProcessExit += (sender, e) =>
-            {
-                if (Directory.Exists(Folder))
-                {
-                    Directory.Delete(Folder, true);
-                }
-            };
         }
 
         /// <summary>

@@ -5,6 +5,7 @@ using Xunit;
 
 namespace marketwatcheryahoo.Tests
 {
+    [Collection("Windows")]
     public class WatchingTests
     {
         private const string Fish = "1301,サンプル水産,";
