@@ -532,6 +532,6 @@ namespace marketwatcheryahoo
 		}
 
 		[System.Runtime.InteropServices.DllImport("kernel32.dll")]
-		private static extern void Sleep( System.Int64 dwMilliseconds );
+		private static extern void Sleep( System.Int64 dwMilliseconds );  
 	}
 }

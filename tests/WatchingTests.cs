@@ -22,11 +22,10 @@ namespace marketwatcheryahoo.Tests
             return Ui.Held(() => ui.Form.timelbl.Text == At(minute));
         }
 
-        private static IEnumerable<Func<bool>> StopAndClose(Ui ui)
+        private static void StopAndClose(Ui ui)
         {
             ui.Form.startbtn.PerformClick();
             ui.Form.Close();
-            yield break;
         }
 
         [Fact]
@@ -114,10 +113,7 @@ namespace marketwatcheryahoo.Tests
                     Assert.Equal(new[] { "1020", "1010", "1" }, new[] { ui.Box("price", 1).Text, ui.Box("preprice", 1).Text, ui.Box("percent", 1).Text });
                     Assert.Equal(new[] { "2400", "2450", "-2" }, new[] { ui.Box("price", 2).Text, ui.Box("preprice", 2).Text, ui.Box("percent", 2).Text });
                     Assert.Equal(At(3), ui.Form.timelbl.Text);
-                    foreach (Func<bool> step in StopAndClose(ui))
-                    {
-                        yield return step;
-                    }
+                    StopAndClose(ui);
                 }
             }
         }
@@ -169,10 +165,10 @@ namespace marketwatcheryahoo.Tests
         }
 
         /// <summary>
-        /// Watches 1301 in row 1 in 分足毎 mode with bar 1, so that 10:02 sets the reference to 1000, then takes
-        /// each price in turn within that minute and gives what row 1 showed for it: change and colour.
+        /// Watches 1301 in row 1 with the menus chosen, while the site gives each (minute, price) in turn, and
+        /// gives what the row showed after each.
         /// </summary>
-        private static List<string> Watch(Action<Form1> choose, int percentage, params int[] prices)
+        private static List<string> Watch(Action<Form1> choose, int bar, int percentage, IEnumerable<(int Minute, int Price)> quotes, Func<Ui, string> read)
         {
             var shown = new List<string>();
             using (var ui = new Ui())
@@ -180,27 +176,32 @@ namespace marketwatcheryahoo.Tests
                 ui.Run(Script());
                 IEnumerable<Func<bool>> Script()
                 {
-                    Site.Write(At(1), Fish + 1000);
-                    ui.Form.bartypemenu.SelectedItem = "分足毎";
+                    Site.Write(At(quotes.First().Minute), Fish + quotes.First().Price);
                     choose(ui.Form);
-                    ui.SetRow(1, "1301", 1, percentage);
+                    ui.SetRow(1, "1301", bar, percentage);
                     ui.Click(ui.Form.startbtn);
-                    yield return Sweep(ui, 1, Fish + 1000);
-                    yield return Sweep(ui, 2, Fish + 1000);
-                    foreach (int price in prices)
+                    foreach ((int minute, int price) in quotes)
                     {
-                        yield return Sweep(ui, 2, Fish + price);
-                        shown.Add(ui.Box("percent", 1).Text + " " + ui.Box("percent", 1).BackColor.Name);
+                        yield return Sweep(ui, minute, Fish + price);
+                        shown.Add(read(ui));
                     }
 
-                    foreach (Func<bool> step in StopAndClose(ui))
-                    {
-                        yield return step;
-                    }
+                    StopAndClose(ui);
                 }
             }
 
             return shown;
+        }
+
+        /// <summary>
+        /// In 分足毎 mode with bar 1, 10:02 sets the reference to 1000; then each price comes within that minute.
+        /// Gives the change and its colour for each price.
+        /// </summary>
+        private static IEnumerable<string> Changes(Action<Form1> choose, int percentage, params int[] prices)
+        {
+            var quotes = new[] { (1, 1000), (2, 1000) }.Concat(prices.Select(price => (2, price)));
+            Action<Form1> every = form => form.bartypemenu.SelectedItem = "分足毎";
+            return Watch(every + choose, 1, percentage, quotes, ui => ui.Box("percent", 1).Text + " " + ui.Box("percent", 1).BackColor.Name).Skip(2);
         }
 
         [Theory]
@@ -209,7 +210,7 @@ namespace marketwatcheryahoo.Tests
         [InlineData("切捨て", 1029, 971, "2 White", "-2 White")]
         public void ThePercentChangeIsRoundedAsChosen(string rounding, int up, int down, string upShown, string downShown)
         {
-            Assert.Equal(new[] { upShown, downShown }, Watch(form => form.roundmenu.SelectedItem = rounding, 50, up, down));
+            Assert.Equal(new[] { upShown, downShown }, Changes(form => form.roundmenu.SelectedItem = rounding, 50, up, down));
         }
 
         [Theory]
@@ -220,7 +221,7 @@ namespace marketwatcheryahoo.Tests
         {
             // A threshold of 5 in % and of 50 in yen, against a reference of 1000.
             int threshold = unit == "%" ? 5 : 50;
-            Assert.Equal(shown, Watch(
+            Assert.Equal(shown, Changes(
                 form =>
                 {
                     form.percentoryenmenu.SelectedItem = unit;
@@ -245,35 +246,12 @@ namespace marketwatcheryahoo.Tests
         }
 
         /// <summary>
-        /// Watches 1301 in row 1 with this bar, the price 1000 + 10 × the minute, and gives the reference shown
-        /// at each minute.
+        /// Gives the reference shown at each minute, with the price 1000 + 10 × the minute.
         /// </summary>
         private static List<string> References(string bartype, int bar, params int[] minutes)
         {
-            var shown = new List<string>();
-            using (var ui = new Ui())
-            {
-                ui.Run(Script());
-                IEnumerable<Func<bool>> Script()
-                {
-                    Site.Write(At(minutes[0]), Fish + 1000);
-                    ui.Form.bartypemenu.SelectedItem = bartype;
-                    ui.SetRow(1, "1301", bar, 50);
-                    ui.Click(ui.Form.startbtn);
-                    foreach (int minute in minutes)
-                    {
-                        yield return Sweep(ui, minute, Fish + (1000 + 10 * minute));
-                        shown.Add(ui.Box("preprice", 1).Text);
-                    }
-
-                    foreach (Func<bool> step in StopAndClose(ui))
-                    {
-                        yield return step;
-                    }
-                }
-            }
-
-            return shown;
+            var quotes = minutes.Select(minute => (minute, 1000 + 10 * minute));
+            return Watch(form => form.bartypemenu.SelectedItem = bartype, bar, 50, quotes, ui => ui.Box("preprice", 1).Text);
         }
     }
 }
