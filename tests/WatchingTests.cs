@@ -22,6 +22,17 @@ namespace marketwatcheryahoo.Tests
             return Ui.Held(() => ui.Form.timelbl.Text == At(minute));
         }
 
+        /// <summary>
+        /// Sets row 1 to 1301, presses スタート and waits for the sweep at 10:01.
+        /// </summary>
+        private static Func<bool> Start(Ui ui)
+        {
+            Site.Write(At(1), Fish + 1000);
+            ui.SetRow(1, "1301", 1, 5);
+            ui.Click(ui.Form.startbtn);
+            return Sweep(ui, 1, Fish + 1000);
+        }
+
         private static void StopAndClose(Ui ui)
         {
             ui.Form.startbtn.PerformClick();
@@ -126,10 +137,7 @@ namespace marketwatcheryahoo.Tests
                 ui.Run(Script());
                 IEnumerable<Func<bool>> Script()
                 {
-                    Site.Write(At(1), Fish + 1000);
-                    ui.SetRow(1, "1301", 1, 5);
-                    ui.Click(ui.Form.startbtn);
-                    yield return Sweep(ui, 1, Fish + 1000);
+                    yield return Start(ui);
                     ui.Form.startbtn.PerformClick();
                     yield return Sweep(ui, 7, Fish + 1200);
                     Assert.Equal("株価取得を停止しました。", ui.Form.status.Text);
@@ -149,10 +157,7 @@ namespace marketwatcheryahoo.Tests
                 ui.Run(Script());
                 IEnumerable<Func<bool>> Script()
                 {
-                    Site.Write(At(1), Fish + 1000);
-                    ui.SetRow(1, "1301", 1, 5);
-                    ui.Click(ui.Form.startbtn);
-                    yield return Sweep(ui, 1, Fish + 1000);
+                    yield return Start(ui);
                     Site.Stop();
                     yield return () => ui.Messages.Count == 2;
                 }
