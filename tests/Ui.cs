@@ -140,7 +140,7 @@ namespace marketwatcheryahoo.Tests
                             waiting = steps.Current;
                         }
                     }
-                    catch (Exception ex) when (!done)
+                    catch (Exception ex)
                     {
                         // Stop and close, so that the program's own loops end and the test can report.
                         failure = ex;
