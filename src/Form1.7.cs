@@ -709,6 +709,7 @@ catch (Exception ex) {
         private void codecheck()
         {
             codecheckflag = false;
+            try
             {
                 byte i = 1;
                 do
@@ -720,11 +721,6 @@ catch (Exception ex) {
                         codecheckresponsestream = codecheckresponse.GetResponseStream();
                         codecheckresponsestreamreader = new StreamReader(codecheckresponsestream, yahooencoder);
                         codecheckhtml = codecheckresponsestreamreader.ReadToEnd();
-                        // 23 is the length of the opening tag searched for, so headpos points just
-                        // past "<h1>". The text up to "</h1>" becomes the row's tooltip.
-                        headpos = 23 + codecheckhtml.IndexOf("<th class=\"symbol\"><h1>");
-                        tailpos = codecheckhtml.IndexOf("</h1>", headpos);
-                        ToolTip1.SetToolTip(code(i), codecheckhtml.Substring(headpos, tailpos - headpos));
                         codecheckresponsestreamreader.Close();
                         codecheckresponsestream.Close();
                         if (codecheckhtml.Contains("一致する銘柄は見つかりませんでした"))
@@ -732,17 +728,34 @@ catch (Exception ex) {
                             MessageBox.Show(i + "番目の証券コードは存在しません。" + "\r\n" + "\r\n" + "確認し修正してからスタートして下さい。");
                             return;
                         }
+
+                        // 23 is the length of the opening tag searched for, so headpos points just
+                        // past "<h1>". The text up to "</h1>" becomes the row's tooltip.
+                        headpos = 23 + codecheckhtml.IndexOf("<th class=\"symbol\"><h1>");
+                        tailpos = codecheckhtml.IndexOf("</h1>", headpos);
+                        ToolTip1.SetToolTip(code(i), codecheckhtml.Substring(headpos, tailpos - headpos));
                     }
 
                     i = (byte)(i + 1);
                 }
                 while (i <= 100);
             }
+            catch (Exception ex)
+            {
+                // A request or read that fails ends the checks as a code not found does, with its
+                // response released.
+                if (ex is WebException && ((WebException)ex).Response != null)
+                    ((WebException)ex).Response.Close();
+                if (codecheckresponse != null)
+                    codecheckresponse.Close();
+                MessageBox.Show("ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。", "エラー");
+                return;
+            }
             codecheckflag = true;
         }
 
         /// <summary>
-        /// A single-row version of codecheck for the row in index. Here the not-found text is
+        /// A single-row version of codecheck for the row in index. As there, the not-found text is
         /// tested before the tooltip is extracted. A blank code passes without any request.
         /// </summary>
         private void codecheck2()
@@ -755,6 +768,8 @@ catch (Exception ex) {
                 codecheckresponsestream = codecheckresponse.GetResponseStream();
                 codecheckresponsestreamreader = new StreamReader(codecheckresponsestream, yahooencoder);
                 codecheckhtml = codecheckresponsestreamreader.ReadToEnd();
+                codecheckresponsestreamreader.Close();
+                codecheckresponsestream.Close();
                 if (codecheckhtml.Contains("一致する銘柄は見つかりませんでした"))
                 {
                     MessageBox.Show(index + "番目の証券コードは存在しません。" + "\r\n" + "\r\n" + "確認し修正して下さい。");
@@ -764,8 +779,6 @@ catch (Exception ex) {
                 headpos = 23 + codecheckhtml.IndexOf("<th class=\"symbol\"><h1>");
                 tailpos = codecheckhtml.IndexOf("</h1>", headpos);
                 ToolTip1.SetToolTip(code(index), codecheckhtml.Substring(headpos, tailpos - headpos));
-                codecheckresponsestreamreader.Close();
-                codecheckresponsestream.Close();
             }
 
             codecheckflag2 = true;

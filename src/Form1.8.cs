@@ -175,7 +175,7 @@ namespace marketwatcheryahoo
 										}
 									}
 								}
-								if(startflags[i] == true && peroryen == true)
+								if(startflags[i] == true && peroryen == true && preprices[i, 0] != 0)
 								{
 									// The rounding modes for a change of +2.3 / -2.3 are: mode 0
 									// gives 2 / -2 (nearest, halves away from zero). Mode 1 gives
@@ -396,10 +396,14 @@ namespace marketwatcheryahoo
 			catch(Exception e)
 			{
 				ProjectData.SetProjectError(e);
-				// Failures at minute 0 are retried by restarting the whole loop. Each retry nests
-				// one more call level.
-				if(Timer.Minute == 0)
+				if(stream != null)
+					stream.Close();
+				// A failure at minute 0 of the site's clock is retried once by restarting the whole
+				// loop. Clearing Timer sends a failure before the next reading of the clock to the
+				// message below.
+				if(Timer.Minute == 0 && Timer != default(System.DateTime))
 				{
+					Timer = default(System.DateTime);
 					readstock();
 					ProjectData.ClearProjectError();
 					return;
@@ -446,9 +450,12 @@ namespace marketwatcheryahoo
 			catch(Exception e)
 			{
 				ProjectData.SetProjectError(e);
+				if(stream != null)
+					stream.Close();
 				// The same minute-0 retry rule as in readstock applies here.
-				if(Timer.Minute == 0)
+				if(Timer.Minute == 0 && Timer != default(System.DateTime))
 				{
+					Timer = default(System.DateTime);
 					readtime();
 					ProjectData.ClearProjectError();
 					return;

@@ -43,7 +43,7 @@ class QuoteSite(BaseHTTPRequestHandler):
                 name, price = quotes[code]
                 page = '<th class="symbol"><h1>%s</h1></th><td class="stoksPrice">%s</td>' % (name, format(price, ",")) + page
             else:
-                page = '<th class="symbol"><h1></h1></th><p>一致する銘柄は見つかりませんでした</p>' + page
+                page = '<p>一致する銘柄は見つかりませんでした</p>' + page
         elif url.path != "/":
             self.send_error(404)
             return

@@ -23,19 +23,23 @@ namespace marketwatcheryahoo.Tests
         }
 
         /// <summary>
-        /// Sets row 1 to 1301, presses スタート and waits for the sweep at 10:01.
+        /// Sets row 1 to 1301, presses スタート and waits for the sweep at 10:01, or at the minute given.
         /// </summary>
-        private static Func<bool> Start(Ui ui)
+        private static Func<bool> Start(Ui ui, int minute = 1)
         {
-            Site.Write(At(1), Fish + 1000);
+            Site.Write(At(minute), Fish + 1000);
             ui.SetRow(1, "1301", 1, 5);
             ui.Click(ui.Form.startbtn);
-            return Sweep(ui, 1, Fish + 1000);
+            return Sweep(ui, minute, Fish + 1000);
         }
 
         private static void StopAndClose(Ui ui)
         {
-            ui.Form.startbtn.PerformClick();
+            if (ui.Form.startbtn.Text == "停止")
+            {
+                ui.Form.startbtn.PerformClick();
+            }
+
             ui.Form.Close();
         }
 
@@ -91,13 +95,16 @@ namespace marketwatcheryahoo.Tests
                     ui.SetRow(1, "1301", 1, 5);
                     Site.Write(At(1), Cars + 2500);
                     ui.Form.startbtn.PerformClick();
+                    Site.Stop();
+                    ui.Form.startbtn.PerformClick();
                 });
 
-                Assert.Equal(4, ui.Messages.Count);
+                Assert.Equal(5, ui.Messages.Count);
                 Assert.Contains("コードが一つも入力されていません。", ui.Messages[0]);
                 Assert.Contains("1番目の設定が終了していません。", ui.Messages[1]);
                 Assert.Contains("1番目の設定が100以上となっています。", ui.Messages[2]);
                 Assert.Contains("1番目の証券コードは存在しません。", ui.Messages[3]);
+                Assert.Contains("ネットワークが不安定か", ui.Messages[4]);
                 Assert.Equal("スタート", ui.Form.startbtn.Text);
                 Assert.True(ui.Form.startbtn.Enabled && ui.Form.roundmenu.Enabled && ui.Button(1).Enabled);
             }
@@ -149,15 +156,17 @@ namespace marketwatcheryahoo.Tests
             }
         }
 
-        [Fact]
-        public void TheSiteGoingAwayStopsTheSweepWithAMessage()
+        [Theory]
+        [InlineData(1)]
+        [InlineData(0)]
+        public void TheSiteGoingAwayStopsTheSweepWithAMessage(int minute)
         {
             using (var ui = new Ui())
             {
                 ui.Run(Script());
                 IEnumerable<Func<bool>> Script()
                 {
-                    yield return Start(ui);
+                    yield return Start(ui, minute);
                     Site.Stop();
                     yield return () => ui.Messages.Count == 2;
                 }
@@ -242,6 +251,14 @@ namespace marketwatcheryahoo.Tests
         public void BeforeModeTakesThePriceBarMinuteChangesBack(int bar, string[] shown)
         {
             Assert.Equal(shown, References("分足前", bar, Enumerable.Range(1, shown.Length).ToArray()));
+        }
+
+        [Fact]
+        public void APriceOfZeroThatBecomesTheReferenceLeavesTheChangeAndTheSweepGoesOn()
+        {
+            var quotes = new[] { (1, 1000), (2, 1000), (3, 1000), (4, 0), (5, 1000), (6, 1000) };
+            List<string> shown = Watch(form => form.bartypemenu.SelectedItem = "分足前", 1, 50, quotes, ui => ui.Box("preprice", 1).Text + " " + ui.Box("percent", 1).Text + " " + ui.Messages.Count);
+            Assert.Equal(new[] { "1000 -100 0", "0 -100 0", "1000 0 0" }, shown.Skip(3));
         }
 
         [Fact]
