@@ -15,8 +15,8 @@ namespace marketwatcheryahoo
 		private decimal[] prices;
 		private bool alarm;
 		private System.Text.Encoding yahooencoder;
-		private System.DateTime Timer;
-		private string TimerString;
+		private System.DateTime sitetime;
+		private string sitetimestring;
 		private string minute;
 		private string[] prevminute;
 		private bool[] startflags;
@@ -109,10 +109,10 @@ namespace marketwatcheryahoo
 									// character of the time text.
 									timehead = yhtml.IndexOf("<p>現在の日時：<strong>") + 17;
 									timetail = yhtml.IndexOf("<", timehead);
-									TimerString = yhtml.Substring(timehead, timetail - timehead);
-									Timer = System.DateTime.Parse(TimerString);
-									timelbl.Text = TimerString;
-									minute = Conversions.ToString(Timer.Minute);
+									sitetimestring = yhtml.Substring(timehead, timetail - timehead);
+									sitetime = System.DateTime.Parse(sitetimestring);
+									timelbl.Text = sitetimestring;
+									minute = Conversions.ToString(sitetime.Minute);
 									status.Text = "株価を取得しています。";
 								}
 
@@ -399,17 +399,17 @@ namespace marketwatcheryahoo
 				if(stream != null)
 					stream.Close();
 				// A failure at minute 0 of the site's clock is retried once by restarting the whole
-				// loop. Clearing Timer sends a failure before the next reading of the clock to the
+				// loop. Clearing sitetime sends a failure before the next reading of the clock to the
 				// message below.
-				if(Timer.Minute == 0 && Timer != default(System.DateTime))
+				if(sitetime.Minute == 0 && sitetime != default(System.DateTime))
 				{
-					Timer = default(System.DateTime);
+					sitetime = default(System.DateTime);
 					readstock();
 					ProjectData.ClearProjectError();
 					return;
 				}
 				else if(Information.Err().Number != 0 && Information.Err().Number != 5 && Information.Err().Number != 57)
-					System.Windows.Forms.MessageBox.Show("株価読込中にエラーが発生しました。" + "\r\n\r\n" + "ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。" + "\r\n\r\n" + "もし以上の理由でない場合は、お手数ですが以下5つの情報を「http://www.support.example/Inquiry.aspx」までお報せ下さい。" + "\r\n\r\n" + "1. お使いのOSとエディション" + "\r\n" + "2. 当ソフトのバージョン: " + ver.FileVersion.ToString() + "\r\n" + "3. エラーが発生した日時: " + TimerString + "\r\n" + "4. エラーメッセージ番号: " + Conversions.ToString(Information.Err().Number) + "\r\n" + "5. エラー内容: " + Information.Err().Description, "エラー");
+					System.Windows.Forms.MessageBox.Show("株価読込中にエラーが発生しました。" + "\r\n\r\n" + "ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。" + "\r\n\r\n" + "もし以上の理由でない場合は、お手数ですが以下5つの情報を「http://www.support.example/Inquiry.aspx」までお報せ下さい。" + "\r\n\r\n" + "1. お使いのOSとエディション" + "\r\n" + "2. 当ソフトのバージョン: " + ver.FileVersion.ToString() + "\r\n" + "3. エラーが発生した日時: " + sitetimestring + "\r\n" + "4. エラーメッセージ番号: " + Conversions.ToString(Information.Err().Number) + "\r\n" + "5. エラー内容: " + Information.Err().Description, "エラー");
 				else if(Information.Err().Number == 5)
 					System.Windows.Forms.MessageBox.Show("株価読込中にエラーが発生しました。" + "\r\n\r\n" + "ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。", "エラー");
 				// Setting startflag to false here keeps the while loop from resuming after an
@@ -439,10 +439,10 @@ namespace marketwatcheryahoo
 					stream.Close();
 					timehead = yhtml.IndexOf("<p>現在の日時：<strong>") + 17;
 					timetail = yhtml.IndexOf("<", timehead);
-					TimerString = yhtml.Substring(timehead, timetail - timehead);
-					Timer = System.DateTime.Parse(TimerString);
-					timelbl.Text = TimerString;
-					minute = Conversions.ToString(Timer.Minute);
+					sitetimestring = yhtml.Substring(timehead, timetail - timehead);
+					sitetime = System.DateTime.Parse(sitetimestring);
+					timelbl.Text = sitetimestring;
+					minute = Conversions.ToString(sitetime.Minute);
 					status.Text = "株価取得を停止しました。";
 					System.Windows.Forms.Application.DoEvents();
 				}
@@ -453,15 +453,15 @@ namespace marketwatcheryahoo
 				if(stream != null)
 					stream.Close();
 				// The same minute-0 retry rule as in readstock applies here.
-				if(Timer.Minute == 0 && Timer != default(System.DateTime))
+				if(sitetime.Minute == 0 && sitetime != default(System.DateTime))
 				{
-					Timer = default(System.DateTime);
+					sitetime = default(System.DateTime);
 					readtime();
 					ProjectData.ClearProjectError();
 					return;
 				}
 				else if(Information.Err().Number != 0 && Information.Err().Number != 5 && Information.Err().Number != 57)
-					System.Windows.Forms.MessageBox.Show("ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。" + "\r\n\r\n" + "もし以上の理由でない場合は、お手数ですが以下5つの情報を「http://www.support.example/Inquiry.aspx」までお報せ下さい。" + "\r\n\r\n" + "1. お使いのOSとエディション" + "\r\n" + "2. 当ソフトのバージョン: " + ver.FileVersion.ToString() + "\r\n" + "3. エラーが発生した日時: " + TimerString + "\r\n" + "4. エラーメッセージ番号: " + Conversions.ToString(Information.Err().Number) + "\r\n" + "5. エラー内容: " + Information.Err().Description, "エラー");
+					System.Windows.Forms.MessageBox.Show("ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。" + "\r\n\r\n" + "もし以上の理由でない場合は、お手数ですが以下5つの情報を「http://www.support.example/Inquiry.aspx」までお報せ下さい。" + "\r\n\r\n" + "1. お使いのOSとエディション" + "\r\n" + "2. 当ソフトのバージョン: " + ver.FileVersion.ToString() + "\r\n" + "3. エラーが発生した日時: " + sitetimestring + "\r\n" + "4. エラーメッセージ番号: " + Conversions.ToString(Information.Err().Number) + "\r\n" + "5. エラー内容: " + Information.Err().Description, "エラー");
 				else if(Information.Err().Number == 5)
 					System.Windows.Forms.MessageBox.Show("ネットワークが不安定か、Yahooファイナンスのデータ提供が停止している事が考えられます。" + "\r\n\r\n" + "しばらく経ってから再開して下さい。", "エラー");
 				errorprocess();

@@ -153,7 +153,7 @@ namespace marketwatcheryahoo
         /// </summary>
         private void readset()
         {
-            byte i, tail, percentTail;
+            byte codeTail, barTail, percentTail;
             string codeRaw = "", barRaw = "", percentRaw = "";
             codeRaw = MySettingsProperty.Settings.code;
             barRaw = MySettingsProperty.Settings.bar;
@@ -168,16 +168,16 @@ namespace marketwatcheryahoo
                         // field and its comma are removed, so the next field starts at index 0.
                         if (i1 >= 1 & i1 < 100)
                         {
-                            tail = (byte)codeRaw.IndexOf(",");
-                            i = (byte)barRaw.IndexOf(",");
+                            codeTail = (byte)codeRaw.IndexOf(",");
+                            barTail = (byte)barRaw.IndexOf(",");
                             percentTail = (byte)percentRaw.IndexOf(",");
-                            code(i1).Text = codeRaw.Substring(0, tail);
+                            code(i1).Text = codeRaw.Substring(0, codeTail);
                             // Conversion.Val reads the leading number and yields 0 for an empty
                             // field, so a blank bar or percentage comes back as 0.
-                            bar(i1).Value = (decimal)Conversion.Val(barRaw.Substring(0, i));
+                            bar(i1).Value = (decimal)Conversion.Val(barRaw.Substring(0, barTail));
                             percentage(i1).Value = (decimal)Conversion.Val(percentRaw.Substring(0, percentTail));
-                            codeRaw = codeRaw.Remove(0, (int)(tail + 1));
-                            barRaw = barRaw.Remove(0, (int)(i + 1));
+                            codeRaw = codeRaw.Remove(0, (int)(codeTail + 1));
+                            barRaw = barRaw.Remove(0, (int)(barTail + 1));
                             percentRaw = percentRaw.Remove(0, (int)(percentTail + 1));
                         }
                         else
@@ -788,7 +788,7 @@ catch (Exception ex) {
         /// Closing is cancelled while any row is still in 設定. MessageBox.Show always returns a
         /// result other than None, so the close is cancelled once the message is dismissed.
         /// </summary>
-        private void Form1_FormClosed(object sender, CancelEventArgs e)
+        private void Form1_FormClosing(object sender, CancelEventArgs e)
         {
             {
                 byte i = 1;

@@ -16,7 +16,7 @@ namespace marketwatcheryahoo
         public Form1()
         {
             this.Load += new System.EventHandler(this.Form1_Load);
-            this.FormClosing += new System.Windows.Forms.FormClosingEventHandler(this.Form1_FormClosed);
+            this.FormClosing += new System.Windows.Forms.FormClosingEventHandler(this.Form1_FormClosing);
             codes = new string[0x65];
             bars = new byte[0x65];
             percents = new int[0x65];
