@@ -6,7 +6,6 @@ namespace marketwatcheryahoo
 {
 	public partial class Form1 : System.Windows.Forms.Form
 	{
-		//inherits from System.Windows.Forms.Form
 		private string[] codes;
 		private byte[] bars;
 		private int[] percents;
@@ -86,11 +85,7 @@ namespace marketwatcheryahoo
 							//取得
 								stockurl = "http://stocks.finance.yahoo.co.jp/stocks/detail/?code=" + codes[i] + ".T";
 								stream = WebClt.OpenRead(stockurl);
-								var strmReader = new System.IO.StreamReader(stream);
-
-								// This reader, using the site's encoding, is the one that is
-								// actually read. The reader created just above is only replaced.
-								strmReader = new System.IO.StreamReader(stream, yahooencoder);
+								var strmReader = new System.IO.StreamReader(stream, yahooencoder);
 								yhtml = strmReader.ReadToEnd();
 								strmReader.Close();
 								stream.Close();
@@ -138,10 +133,7 @@ namespace marketwatcheryahoo
 										// goes into slot 3.
 										if(bars[i] > 0)
 										{
-											byte j;
-											byte loopTo;
-											loopTo = (byte)(bars[i] - 1);
-											for(j = 0; j <= loopTo; j++)
+											for(byte j = 0; j < bars[i]; j++)
 												preprices[i, j] = preprices[i, j + 1];
 										}
 										preprices[i, bars[i]] = prices[i];
@@ -157,8 +149,7 @@ namespace marketwatcheryahoo
 										// current price, one slot per minute change. Filling the
 										// last slot (j == bars[i]) switches the code over to the
 										// rolling phase.
-										byte loopTo1 = bars[i];
-										for(byte j = 0; j <= loopTo1; j++)
+										for(byte j = 0; j <= bars[i]; j++)
 										{
 											if(preprices[i, j] == 0)
 											{
@@ -201,7 +192,7 @@ namespace marketwatcheryahoo
 									// Colouring and beeping happen only when both prices are
 									// positive. A failed parse (0) leaves the previous colour in
 									// place.
-									if(prices[i] > 0 == true && preprices[i, 0] > 0 == true)
+									if(prices[i] > 0 && preprices[i, 0] > 0)
 									{
 										if(percentages >= percents[i])
 										{
@@ -244,7 +235,7 @@ namespace marketwatcheryahoo
 									// band.
 									percentages = prices[i] - preprices[i, 0];
 									percent(i).Text = Conversions.ToString(percentages);
-									if(prices[i] > 0 == true && preprices[i, 0] > 0 == true)
+									if(prices[i] > 0 && preprices[i, 0] > 0)
 									{
 										if(percentages >= percents[i])
 										{
@@ -310,7 +301,7 @@ namespace marketwatcheryahoo
 											percentages = decimal.Truncate(percentages);
 									}
 									percent(i).Text = Conversions.ToString(percentages);
-									if(prices[i] > 0 == true && preprices[i, 0] > 0 == true)
+									if(prices[i] > 0 && preprices[i, 0] > 0)
 									{
 										if(percentages >= percents[i])
 										{
@@ -347,7 +338,7 @@ namespace marketwatcheryahoo
 								{
 									percentages = prices[i] - preprices[i, 0];
 									percent(i).Text = Conversions.ToString(percentages);
-									if(prices[i] > 0 == true && preprices[i, 0] > 0 == true)
+									if(prices[i] > 0 && preprices[i, 0] > 0)
 									{
 										if(percentages >= percents[i])
 										{
@@ -431,9 +422,7 @@ namespace marketwatcheryahoo
 				{
 					stockurl = "http://stocks.finance.yahoo.co.jp/";
 					stream = WebClt.OpenRead(stockurl);
-					var strmReader = new System.IO.StreamReader(stream);
-
-					strmReader = new System.IO.StreamReader(stream, yahooencoder);
+					var strmReader = new System.IO.StreamReader(stream, yahooencoder);
 					yhtml = strmReader.ReadToEnd();
 					strmReader.Close();
 					stream.Close();

@@ -131,19 +131,13 @@ namespace marketwatcheryahoo
         /// </summary>
         private void changecolor()
         {
-            var ie = Controls.GetEnumerator();
-            try
+            foreach (Control tb in Controls)
             {
-                while (ie.MoveNext())
+                if (tb.GetType() == typeof(TextBox) | tb.GetType() == typeof(NumericUpDown))
                 {
-                    Control tb = (Control)ie.Current;
-                    if (tb.GetType() == typeof(TextBox) | tb.GetType() == typeof(NumericUpDown))
-                    {
-                        tb.BackColor = Color.White;
-                    }
+                    tb.BackColor = Color.White;
                 }
             }
-            finally { if (ie is IDisposable) (ie as IDisposable).Dispose(); }
         }
 
         /// <summary>
@@ -154,10 +148,9 @@ namespace marketwatcheryahoo
         private void readset()
         {
             byte codeTail, barTail, percentTail;
-            string codeRaw = "", barRaw = "", percentRaw = "";
-            codeRaw = MySettingsProperty.Settings.code;
-            barRaw = MySettingsProperty.Settings.bar;
-            percentRaw = MySettingsProperty.Settings.percentage;
+            string codeRaw = MySettingsProperty.Settings.code;
+            string barRaw = MySettingsProperty.Settings.bar;
+            string percentRaw = MySettingsProperty.Settings.percentage;
             if (!string.IsNullOrEmpty(codeRaw) & !string.IsNullOrEmpty(barRaw) & !string.IsNullOrEmpty(percentRaw))
             {
                 byte i1 = 1;
@@ -176,9 +169,9 @@ namespace marketwatcheryahoo
                             // field, so a blank bar or percentage comes back as 0.
                             bar(i1).Value = (decimal)Conversion.Val(barRaw.Substring(0, barTail));
                             percentage(i1).Value = (decimal)Conversion.Val(percentRaw.Substring(0, percentTail));
-                            codeRaw = codeRaw.Remove(0, (int)(codeTail + 1));
-                            barRaw = barRaw.Remove(0, (int)(barTail + 1));
-                            percentRaw = percentRaw.Remove(0, (int)(percentTail + 1));
+                            codeRaw = codeRaw.Remove(0, codeTail + 1);
+                            barRaw = barRaw.Remove(0, barTail + 1);
+                            percentRaw = percentRaw.Remove(0, percentTail + 1);
                         }
                         else
                         {
@@ -299,8 +292,7 @@ try {
                         // divide 60. The lookup compares text, so the decimal's string form must
                         // match exactly, for example "5".
                         var array = new string[] { "1", "2", "3", "4", "5", "6", "10", "12", "15", "20", "30", "60" };
-                        string[] strArray = array;
-                        int num = Array.IndexOf(strArray, bar(index).Value.ToString());
+                        int num = Array.IndexOf(array, bar(index).Value.ToString());
                         if (num == -1)
                         {
                             MessageBox.Show("現在「分足前/分足毎設定」では「分足毎」が選択されています。" + "\r\n\r\n分足毎の設定は60分を割切れる値を設定して下さい。" + "\r\n\r\n1分足、2分足、3分足、4分足、5分足、6分足、10分足、20分足、30分足、60分足のいずれかになります。");
@@ -388,7 +380,7 @@ catch (Exception ex) {
                     // Monitoring cannot start while any row is still open for editing.
                     if (Operators.CompareString(Button(i).Text, "設定", false) == 0)
                     {
-                        MessageBox.Show((int)i + "番目の設定が終了していません。" + "\r\n" + "設定を終了させてからスタートして下さい。");
+                        MessageBox.Show(i + "番目の設定が終了していません。" + "\r\n" + "設定を終了させてからスタートして下さい。");
                         startbtn.Enabled = true;
                         enablemenu();
                         enablechange();
@@ -432,7 +424,7 @@ catch (Exception ex) {
                     byte i4 = 1;
                     do
                     {
-                        stopflag[(int)i4] = false;
+                        stopflag[i4] = false;
                         i4 = (byte)(i4 + 1);
                     }
                     while (i4 <= 100);
@@ -462,7 +454,7 @@ catch (Exception ex) {
                     {
                         if (Operators.CompareString(Button(i1).Text, "設定", false) == 0)
                         {
-                            MessageBox.Show((int)i1 + "番目の設定が終了していません。" + "\r\n" + "設定を終了させてから停止して下さい。");
+                            MessageBox.Show(i1 + "番目の設定が終了していません。" + "\r\n" + "設定を終了させてから停止して下さい。");
                             startbtn.Enabled = true;
                             return;
                         }
@@ -475,7 +467,7 @@ catch (Exception ex) {
                         i2 = 1;
                         do
                         {
-                            stopflag[(int)i2] = true;
+                            stopflag[i2] = true;
                             i2 = (byte)(i2 + 1);
                         }
                         while (i2 <= 100);
@@ -624,7 +616,7 @@ catch (Exception ex) {
                             i = 0;
                             do
                             {
-                                preprices[(int)i1, (int)i] = 0;
+                                preprices[i1, i] = 0;
                                 i = (byte)(i + 1);
                             }
                             while (i <= 60);
@@ -634,7 +626,7 @@ catch (Exception ex) {
                     else
                     {
                         if (!bartype)
-                            preprices[(int)i1, 0] = 0;
+                            preprices[i1, 0] = 0;
                     }
 
                     percent(i1).Text = null;
@@ -820,9 +812,7 @@ catch (Exception ex) {
         /// </summary>
         private void writeset()
         {
-            string barbuf;
-            string codebuf = "", percentbuf = "";
-            barbuf = "";
+            string codebuf = "", barbuf = "", percentbuf = "";
             byte ii = 1;
             do
             {
