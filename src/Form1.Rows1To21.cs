@@ -86,9 +86,6 @@ namespace marketwatcheryahoo
 
 		internal virtual TextBox percent6 { get; set; }
 
-		/// <summary>
-		/// Row 6 declares no Button6, unlike the other rows.
-		/// </summary>
 		internal virtual TextBox preprice6 { get; set; }
 
 		internal virtual NumericUpDown percentage6 { get; set; }

@@ -21,11 +21,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _percent93 = value; }
 		}
-		/// <summary>
-		/// Button numbers do not follow row numbers. Button83 sits with row 93, Button84 with row
-		/// 92, and so on, with buttons counting up while rows count down. Find a row's button by
-		/// its position here, never by matching digits.
-		/// </summary>
 		internal virtual System.Windows.Forms.Button Button83 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _Button83; }
@@ -75,9 +70,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code93 = value; }
 		}
-		/// <summary>
-		/// Row 92 repeats the row-93 layout and is paired with Button84.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent92 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent92; }
@@ -120,19 +112,12 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code92 = value; }
 		}
-		/// <summary>
-		/// Row suffixes go from 92 to 90 here, skipping 91. A loop that builds control names from
-		/// consecutive numbers would reach a name with no property behind it.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent90 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent90; }
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _percent90 = value; }
 		}
-		/// <summary>
-		/// Button85 belongs to row 90, not to a row numbered 91.
-		/// </summary>
 		internal virtual System.Windows.Forms.Button Button85 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _Button85; }
@@ -169,9 +154,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code90 = value; }
 		}
-		/// <summary>
-		/// Row 89 is paired with Button86.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent89 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent89; }
@@ -214,9 +196,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code89 = value; }
 		}
-		/// <summary>
-		/// Row 88 is paired with Button87.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent88 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent88; }
@@ -259,9 +238,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code88 = value; }
 		}
-		/// <summary>
-		/// Row 87 is paired with Button88.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent87 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent87; }
@@ -304,9 +280,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code87 = value; }
 		}
-		/// <summary>
-		/// Row 86 is paired with Button89.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent86 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent86; }
@@ -349,9 +322,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code86 = value; }
 		}
-		/// <summary>
-		/// Row 85 is paired with Button90.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent85 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent85; }
@@ -394,9 +364,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code85 = value; }
 		}
-		/// <summary>
-		/// Row 84 is paired with Button91.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent84 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent84; }
@@ -439,9 +406,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code84 = value; }
 		}
-		/// <summary>
-		/// Row 83 is paired with Button92.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent83 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent83; }
@@ -484,9 +448,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code83 = value; }
 		}
-		/// <summary>
-		/// Row 82 is paired with Button93.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent82 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent82; }
@@ -529,10 +490,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _code82 = value; }
 		}
-		/// <summary>
-		/// Row suffixes go from 82 to 80 here, skipping 81. Row 80 is paired with Button94, so the
-		/// pairing keeps advancing by one even where a row number is skipped.
-		/// </summary>
 		internal virtual System.Windows.Forms.TextBox percent80 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _percent80; }
@@ -585,11 +542,6 @@ namespace marketwatcheryahoo
 			[MethodImpl(MethodImplOptions.Synchronized), DebuggerNonUserCode()]
 			set { _percent79 = value; }
 		}
-		/// <summary>
-		/// Button95 goes with row 79. The button number grows by one for each row declared, so the
-		/// sum of row and button suffixes stays 176 until a row number is skipped: 93 + 83 = 176,
-		/// while after a skip 80 + 94 = 174.
-		/// </summary>
 		internal virtual System.Windows.Forms.Button Button95 {
 			[System.Diagnostics.DebuggerNonUserCode()]
 			get { return _Button95; }
